@@ -116,7 +116,7 @@ Public Class Form1
         ' "" and take the Else branch.
         Dim ReplaceString As String = Strings.Right(File.DirectoryName, Len(File.DirectoryName) - Len(CurDir() & "\Music"))
         If ReplaceString <> "" Then
-            ReplaceString = Replace(ReplaceString, "\", "\\")
+            ReplaceString = Replace(ReplaceString, Path.DirectorySeparatorChar, "\\")
             Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music" + ReplaceString + "\\" + File.Name + Chr(34) + ",")
         Else
             Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music\\" + File.Name + Chr(34) + ",")
