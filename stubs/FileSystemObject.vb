@@ -3,7 +3,7 @@
 Public Class FileSystemObject
 
     '- Creates the file, or replaces it when overwrite is True; fails when it exists and overwrite is False
-    Public Function CreateTextFile(ByVal fileName As String, Optional ByVal overwrite As Boolean = True) As TextStream
+    Public Function CreateTextFile(ByVal fileName As String, ByVal overwrite As Boolean) As TextStream
         Return New TextStream(New IO.FileStream(fileName, If(overwrite, IO.FileMode.Create, IO.FileMode.CreateNew)))
     End Function
 End Class

@@ -8,7 +8,7 @@ Public Class WScriptShell
     End Function
 
     '- Runs the command line through the system shell; returns its exit code when waiting, else 0
-    Public Function Run(ByVal command As String, Optional ByVal windowStyle As Integer = 1, Optional ByVal waitOnReturn As Boolean = False) As Integer
+    Public Function Run(ByVal command As String, ByVal windowStyle As Integer, ByVal waitOnReturn As Boolean) As Integer
         '- Mono splits Arguments by the shell's quoting rules, so the command goes in single quotes
         Dim startInfo As New ProcessStartInfo("/bin/sh", "-c '" & command.Replace("'", "'\''") & "'")
         startInfo.UseShellExecute = False
