@@ -66,7 +66,7 @@ Public Class Form1
                 Dim fileString As New FileInfo(File.FullName)
                 ListID3TagsFile(fileString)
             End If
-            Invoke(New MethodInvoker(Sub() ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + 1))
+            Invoke(New MethodInvoker(Sub() ToolStripProgressBar1.Value = Math.Min(ToolStripProgressBar1.Value + 1, ToolStripProgressBar1.Maximum)))
         Next
         '- \- Loops the current folder Searching for ANy Folder types
         For Each Directory As DirectoryInfo In Fldr.GetDirectories()
@@ -92,9 +92,8 @@ Public Class Form1
         For Each DI As DirectoryInfo In Fldr.GetDirectories()
             EnumDIRList(DI) : ' Recursive. 
         Next
-        ' Maximum ends as the total file count. ListID3TagsFS adds 1 to Value per file, so Value
-        ' stays within range only while the folder still holds the files counted by the last
-        ' listing.
+        ' Maximum ends as the total file count. ListID3TagsFS adds 1 to Value per file and stops
+        ' at Maximum when the folder holds more files than the last listing counted.
         ToolStripProgressBar1.Maximum = NumOfFiles
     End Sub
 
@@ -142,8 +141,8 @@ Public Class Form1
 
     '\Run BackgroundWorker1 when Button2 is clicked
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' RunWorkerAsync throws if the worker is still busy.
-        BackgroundWorker1.RunWorkerAsync()
+        ' A click while the playlist is still being generated is ignored.
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     '\Refreshes ListBox when Button1 is Clicked

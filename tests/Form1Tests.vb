@@ -87,6 +87,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub GenerateAgainWhileBusyIsIgnoredAndFilesAddedSinceTheListingAreWritten()
+        File.Copy(Path.Combine(folder, "Music", "a.mp3"), Path.Combine(folder, "Music", "c.mp3"))
+        form.Button2.PerformClick()
+        form.Button2.PerformClick()
+        WaitWhileGenerating()
+        Dim playlist As String = File.ReadAllText(Path.Combine(folder, "MusicPlayer_GeneratedPlaylist.lua"))
+        Assert.Contains(vbTab & "[3] = {", playlist)
+        Assert.EndsWith("};" & vbCrLf, playlist)
+    End Sub
+
+    <Fact>
     Public Sub HelpAboutShowsTheVersionAndOkClosesIt()
         form.MenuItem4.PerformClick()
         Dim about As AboutBox1 = Application.OpenForms.OfType(Of AboutBox1)().Single()
