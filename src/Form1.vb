@@ -44,7 +44,7 @@ Public Class Form1
         ToolStripProgressBar1.Minimum = 0
         ToolStripProgressBar1.Maximum = 100
         ToolStripProgressBar1.Value = 0
-        StartingCall_EnumDIRList(Dir)
+        If Directory.Exists(Dir.FullName) Then StartingCall_EnumDIRList(Dir)
     End Sub
 
     '\---Fucking codes
@@ -147,7 +147,7 @@ Public Class Form1
 
     '\Refreshes ListBox when Button1 is Clicked
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        StartingCall_EnumDIRList(Dir)
+        If Directory.Exists(Dir.FullName) Then StartingCall_EnumDIRList(Dir)
     End Sub
 
     '\Runs the Generate function on a seperate thread to unityze app
