@@ -63,8 +63,7 @@ Public Class Form1
                 ListID3TagsFile(filesfileString)
             Else
                 '\ Sets skips file string and locates files Based on Fldr.FullName locaation
-                Dim fileString As New FileInfo(File.FullName)
-                ListID3TagsFile(fileString)
+                ListID3TagsFile(File)
             End If
             Invoke(New MethodInvoker(Sub() ToolStripProgressBar1.Value = Math.Min(ToolStripProgressBar1.Value + 1, ToolStripProgressBar1.Maximum)))
         Next
@@ -100,9 +99,7 @@ Public Class Form1
     '\---Function to add ID3 tag data to Playlist File
     Public Sub ListID3TagsFile(ByVal File As FileInfo)
         Invoke(New MethodInvoker(Sub() ToolStripStatusLabel1.Text = "Adding " & File.Name & "..."))
-        ' -AliasCode
-        Dim fileString As String = File.FullName
-        Dim tagArray As Array = MotherFucker.Bitches.UltraID3_Reader(fileString)
+        Dim tagArray As Array = MotherFucker.Bitches.UltraID3_Reader(File.FullName)
         ' inc is reset to 1 in DoWork and raised once per file, so entries get consecutive Lua
         ' indexes starting at 1.
         Playlist.WriteLine("" + Chr(9) + "[" & inc & "]" & " = {")
