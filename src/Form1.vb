@@ -27,7 +27,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '- Var Declerations AND FUCKIN STUFF!
         escquote = "\" & Chr(34)
-        CRLF = Chr(13) & Chr(10)
+        CRLF = vbCrLf
         Text = "Playlist Maker for MusicPlayer"
         ToolStripStatusLabel1.Text = "Initializing..."
         '- Check To see if the Music folder Exist's for the Object
@@ -49,7 +49,7 @@ Public Class Form1
 
     '\---Fucking codes
     Public Sub ListID3TagsFS(ByVal Fldr As DirectoryInfo)
-        Dim Filefolderstring As String = "" & Chr(0)
+        Dim Filefolderstring As String = vbNullChar
         '- Check if Fldr.FullName/CurDir\Music Is What Is being Parsed if Not under clause sets FldersFileString to the current Fuckin Folder 
         If (Fldr.FullName <> CurDir() & "\Music\") Then
             Filefolderstring = Fldr.FullName & "\"
@@ -58,7 +58,7 @@ Public Class Form1
         '- \- Loops the Current folder Searching for .mp3 files
         For Each File As FileInfo In Fldr.GetFiles("*.mp3")
             '\ If FilesFileString Is NOT NULL then sets filesfileString with Added file name
-            If Filefolderstring <> Chr(0) Then
+            If Filefolderstring <> vbNullChar Then
                 Dim filesfileString As New FileInfo(Filefolderstring & File.Name)
                 ListID3TagsFile(filesfileString)
             Else
@@ -102,7 +102,7 @@ Public Class Form1
         Dim tagArray As Array = MotherFucker.Bitches.UltraID3_Reader(File.FullName)
         ' inc is reset to 1 in DoWork and raised once per file, so entries get consecutive Lua
         ' indexes starting at 1.
-        Playlist.WriteLine("" + Chr(9) + "[" & inc & "]" & " = {")
+        Playlist.WriteLine(vbTab + "[" & inc & "]" & " = {")
 
         ' The relative folder is the tail of the file's folder after the music root. For example,
         ' with the current directory C:\Tool, "C:\Tool\Music\Rock" (18 chars) minus
@@ -111,19 +111,19 @@ Public Class Form1
         Dim ReplaceString As String = Strings.Right(File.DirectoryName, Len(File.DirectoryName) - Len(CurDir() & "\Music"))
         If ReplaceString <> "" Then
             ReplaceString = Replace(ReplaceString, Path.DirectorySeparatorChar, "\\")
-            Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music" + ReplaceString + "\\" + File.Name + Chr(34) + ",")
+            Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music" + ReplaceString + "\\" + File.Name + Chr(34) + ",")
         Else
-            Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music\\" + File.Name + Chr(34) + ",")
+            Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Filename" + Chr(34) + "]" + " = " + Chr(34) + "Interface\\AddOns\\MusicPlayer\\Music\\" + File.Name + Chr(34) + ",")
         End If
         ' Duration and Quality are written without quotes, so tagArray(0) and tagArray(1) go into
         ' the script as raw Lua values. Only indexes 2 to 5 are escaped and quoted.
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Duration" + Chr(34) + "]" + " = " & tagArray(0) & ",")
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Quality" + Chr(34) + "]" + " = " & tagArray(1) & ",")
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Artist" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(2)) & Chr(34) & ",")
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Title" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(3)) & Chr(34) & ",")
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Album" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(4)) & Chr(34) & ",")
-        Playlist.WriteLine("" + Chr(9) + Chr(9) + "[" + Chr(34) + "Genre" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(5)) & Chr(34) & ",")
-        Playlist.WriteLine("" + Chr(9) + "},")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Duration" + Chr(34) + "]" + " = " & tagArray(0) & ",")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Quality" + Chr(34) + "]" + " = " & tagArray(1) & ",")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Artist" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(2)) & Chr(34) & ",")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Title" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(3)) & Chr(34) & ",")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Album" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(4)) & Chr(34) & ",")
+        Playlist.WriteLine(vbTab + vbTab + "[" + Chr(34) + "Genre" + Chr(34) + "]" + " = " + Chr(34) & EscapeLuaString(tagArray(5)) & Chr(34) & ",")
+        Playlist.WriteLine(vbTab + "},")
         inc = inc + 1
 
     End Sub
