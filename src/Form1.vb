@@ -44,7 +44,7 @@ Public Class Form1
         ToolStripProgressBar1.Minimum = 0
         ToolStripProgressBar1.Maximum = 100
         ToolStripProgressBar1.Value = 0
-        If Directory.Exists(Dir.FullName) Then StartingCall_EnumDIRList(Dir)
+        StartingCall_EnumDIRList(Dir)
     End Sub
 
     '\---Fucking codes
@@ -75,6 +75,7 @@ Public Class Form1
 
     '- Initial Call to the Recursive Routine
     Public Sub StartingCall_EnumDIRList(ByVal Directory As DirectoryInfo)
+        If Not IO.Directory.Exists(Directory.FullName) Then Exit Sub : ' A missing music folder lists nothing
         NumOfFiles = 0 : ' Initialize our Counter
         ListBox1.Items.Clear() : ' Empty the listbox
         EnumDIRList(Directory) : ' Perform the actual Recursive routine
@@ -144,7 +145,7 @@ Public Class Form1
 
     '\Refreshes ListBox when Button1 is Clicked
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Directory.Exists(Dir.FullName) Then StartingCall_EnumDIRList(Dir)
+        StartingCall_EnumDIRList(Dir)
     End Sub
 
     '\Runs the Generate function on a seperate thread to unityze app
